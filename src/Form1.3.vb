@@ -58,9 +58,7 @@ Partial Public Class Form1
                 nummer = nächsteT(Z).Termin1 & "." & nächsteT(Z).termin2 & "." & nächsteT(Z).termin3 'zu Datum parsen. 
                 ty = Z
                 umwandlungT(ty) 'Zahl in Fach
-                ' Both bounds are exclusive here, so a test due today or exactly seven days ahead
-                ' gives no message.
-                If nummer > Now.Date And nummer < Now.Date.AddDays(7) Then
+                If nummer >= Now.Date And nummer <= Now.Date.AddDays(7) Then
                     MsgBox(nummer & "-Test in " & ty)
                 End If
             End If
@@ -414,7 +412,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' While Kontrolle exists the tick does nothing; only its removal unlocks the window.
         If System.IO.File.Exists("Kontrolle") Then
         Else

@@ -333,11 +333,11 @@ Partial Public Class Form1
         weniger(lb25)
     End Sub
 
-    Private Sub lb35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb35.Click
         weniger(lb35)
     End Sub
 
-    Private Sub lb45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb45.Click
         weniger(lb45)
     End Sub
 
@@ -349,7 +349,7 @@ Partial Public Class Form1
         weniger(lb24)
     End Sub
 
-    Private Sub lb34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb34.Click
         weniger(lb34)
     End Sub
 
@@ -357,11 +357,11 @@ Partial Public Class Form1
         weniger(lb3)
     End Sub
 
-    Private Sub lb33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb33.Click
         weniger(lb33)
     End Sub
 
-    Private Sub lb43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb43.Click
         weniger(lb43)
     End Sub
 
@@ -373,7 +373,7 @@ Partial Public Class Form1
         weniger(lb19)
     End Sub
 
-    Private Sub lb36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb36.Click
         weniger(lb36)
     End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class Form1
         weniger(lb20)
     End Sub
 
-    Private Sub lb47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb47.Click
         weniger(lb47)
     End Sub
 
@@ -413,7 +413,7 @@ Partial Public Class Form1
         weniger(lb16)
     End Sub
 
-    Private Sub lb49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb49.Click
         weniger(lb49)
     End Sub
 
@@ -429,11 +429,11 @@ Partial Public Class Form1
         weniger(lb9)
     End Sub
 
-    Private Sub lb48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb48.Click
         weniger(lb48)
     End Sub
 
-    Private Sub lb44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb44.Click
         weniger(lb44)
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class Form1
         weniger(lb8)
     End Sub
 
-    Private Sub lb39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb39.Click
         weniger(lb39)
     End Sub
 
@@ -453,15 +453,15 @@ Partial Public Class Form1
         weniger(lb29)
     End Sub
 
-    Private Sub lb32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb32.Click
         weniger(lb32)
     End Sub
 
-    Private Sub lb38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb38.Click
         weniger(lb38)
     End Sub
 
-    Private Sub lb50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb50.Click
         weniger(lb50)
     End Sub
 
@@ -469,7 +469,7 @@ Partial Public Class Form1
         weniger(lb13)
     End Sub
 
-    Private Sub lb42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb42.Click
         weniger(lb42)
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class Form1
         weniger(lb22)
     End Sub
 
-    Private Sub lb46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb46.Click
         weniger(lb46)
     End Sub
 
@@ -493,11 +493,11 @@ Partial Public Class Form1
         weniger(lb6)
     End Sub
 
-    Private Sub lb40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb40.Click
         weniger(lb40)
     End Sub
 
-    Private Sub lb37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb37.Click
         weniger(lb37)
     End Sub
 
@@ -505,11 +505,11 @@ Partial Public Class Form1
         weniger(lb2)
     End Sub
 
-    Private Sub lb41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb41.Click
         weniger(lb41)
     End Sub
 
-    Private Sub lb31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb31.Click
         weniger(lb31)
     End Sub
 
@@ -528,12 +528,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' Deletes the saved test records and clears their copy in memory. Everything here depends on
     ''' Arbeit.dll existing: if it is absent, the in-memory entries are left as they are and
-    ''' notarb.dll is kept even when it exists.
+    ''' NotArb.dll is kept even when it exists.
     ''' </summary>
-    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         If System.IO.File.Exists("Arbeit.dll") = True Then
             ' The file is deleted before the entries are cleared. If Kill raises an exception, for
-            ' example on a locked file, memory stays as it was and notarb.dll stays in place. The
+            ' example on a locked file, memory stays as it was and NotArb.dll stays in place. The
             ' file name is relative, so it resolves against the current working directory.
             Kill("Arbeit.dll")
             Dim i As Int16
@@ -547,19 +547,19 @@ Partial Public Class Form1
                 nächste(i).termin3 = ""
                 nächste(i).Thema = ""
             Next
-            ' notarb.dll is removed only after Arbeit.dll is deleted and the entries are cleared,
+            ' NotArb.dll is removed only after Arbeit.dll is deleted and the entries are cleared,
             ' so a failure earlier in this method keeps it.
-            If System.IO.File.Exists("notarb.dll") = True Then
-                Kill("notarb.dll")
+            If System.IO.File.Exists("NotArb.dll") = True Then
+                Kill("NotArb.dll")
             End If
         End If
     End Sub
 
     ''' <summary>
     ''' Does the same for the homework records. It acts only when Hausaufgaben.dll exists, and only
-    ''' in that case is nothaus.dll deleted.
+    ''' in that case is NotHaus.dll deleted.
     ''' </summary>
-    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
         If System.IO.File.Exists("Hausaufgaben.dll") = True Then
             ' The file is deleted before memory is cleared, so if Kill fails, HA keeps its
             ' contents.
@@ -574,8 +574,8 @@ Partial Public Class Form1
                 HA(i).Nr_4 = ""
                 HA(i).Nr_5 = ""
             Next
-            If System.IO.File.Exists("nothaus.dll") = True Then
-                Kill("nothaus.dll")
+            If System.IO.File.Exists("NotHaus.dll") = True Then
+                Kill("NotHaus.dll")
             End If
         End If
     End Sub
@@ -585,7 +585,7 @@ Partial Public Class Form1
     ''' exists, each tick does nothing. Windows Forms timer ticks run on the UI thread, so vergleich
     ''' runs there too.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If System.IO.File.Exists("nurmalkurz.abc") = False Then
             ' The timer is stopped before vergleich runs, so the refresh happens once per Start.
             ' If vergleich throws, the timer stays stopped and does not retry on later ticks.
@@ -598,7 +598,7 @@ Partial Public Class Form1
     ''' This has the opposite trigger to Timer2: the refresh runs when the marker schonwiederwas.abc
     ''' appears.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If System.IO.File.Exists("schonwiederwas.abc") = True Then
             ' The marker is deleted before refreshing, so each marker file causes at most one
             ' vergleich call from this timer.
@@ -611,7 +611,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Prüfung()
         TPrüfung()
     End Sub

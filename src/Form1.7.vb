@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' whatever saved files exist. The clearing must come first so that data with no file on disk
     ''' does not survive the reset.
     ''' </summary>
-    Private Sub MenuItem4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         Lb1.ForeColor = Color.Black
         lb2.ForeColor = Color.Black
         lb3.ForeColor = Color.Black
@@ -330,12 +330,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
         Dim z As Short
-        ' Windows file names are not case-sensitive, so this deletes the same file that the reset
-        ' handler reads as Test.dll.
-        If File.Exists("test.dll") = True Then
-            Kill("test.dll")
+        If File.Exists("Test.dll") = True Then
+            Kill("Test.dll")
             For z = 0 To 12
                 ' Only slots 0 to 12 are cleared here. The Tarb flags in memory are left as they
                 ' are.
@@ -344,10 +342,10 @@ Partial Public Class Form1
                 nächsteT(z).termin3 = ""
                 nächsteT(z).Thema = ""
             Next z
-            ' The flag file is deleted only when the test file existed, so a lone nottest.dll is
+            ' The flag file is deleted only when the test file existed, so a lone Nottest.dll is
             ' kept.
-            If File.Exists("nottest.dll") = True Then
-                Kill("nottest.dll")
+            If File.Exists("Nottest.dll") = True Then
+                Kill("Nottest.dll")
             End If
         End If
     End Sub
