@@ -45,9 +45,11 @@ Public Class HauptfensterTests
         Dim haupt = Starten()
 
         haupt.MenuItem2.PerformClick()
-        Assert.Equal({0.2, 1}, {haupt.Opacity, If(haupt.MenuItem2.Text = "erscheinen", 1, 0)})
+        Assert.Equal(0.2, haupt.Opacity)
+        Assert.Equal("erscheinen", haupt.MenuItem2.Text)
         haupt.MenuItem2.PerformClick()
-        Assert.Equal({1.0, 1}, {haupt.Opacity, If(haupt.MenuItem2.Text = "verstecken", 1, 0)})
+        Assert.Equal(1.0, haupt.Opacity)
+        Assert.Equal("verstecken", haupt.MenuItem2.Text)
     End Sub
 
     <Fact>
