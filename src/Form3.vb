@@ -16,6 +16,9 @@ Public Class Form3
 
     Private Fach As Short
     Private abc As String
+    ' The default record of 128 bytes holds about 23 characters per task once all five are filled;
+    ' a longer record keeps ordinary task texts from raising "Bad record length".
+    Private Const Satzlänge As Integer = 1024
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The subject index is the whole content of merksache.abc converted to a Short. It indexes
@@ -31,7 +34,7 @@ Public Class Form3
         If System.IO.File.Exists("Hausaufgaben.dll") = True Then
             nr = CShort(FreeFile())
             datei = "Hausaufgaben.dll"
-            FileOpen(nr, datei, OpenMode.Random)
+            FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
             For a = 0 To 13
                 FileGet(nr, HA(a), a + 1)
             Next
@@ -41,7 +44,7 @@ Public Class Form3
             ' every record.
             nr = CShort(FreeFile())
             datei = "Hausaufgaben.dll"
-            FileOpen(nr, datei, OpenMode.Random)
+            FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
             For a = 0 To 13
                 HA(a).Nr_1 = "nichts"
                 HA(a).Nr_2 = "nichts"
@@ -145,8 +148,8 @@ Public Class Form3
         Dim datei As String = "Hausaufgaben.dll"
         Dim nr As Short = CShort(FreeFile())
         Dim i As Short
-        FileOpen(nr, datei, OpenMode.Random)
-        For i = 1 To 13
+        FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
+        For i = 0 To 13
             FilePut(nr, HA(i), 1 + i)
         Next
         FileClose(nr)
@@ -172,7 +175,7 @@ Public Class Form3
     Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dim nr As Short = CShort(FreeFile())
         Dim datei As String = "Hausaufgaben.dll"
-        FileOpen(nr, datei, OpenMode.Random)
+        FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
         Dim I As Short
         For I = 0 To 13
             FilePut(nr, HA(I), I + 1)

@@ -59,6 +59,24 @@ Public Class FensterTests
         Assert.Equal(Color.Bisque, haupt.Lb1.BackColor)
     End Sub
 
+    <Fact>
+    Public Sub Homework_KeepsFiveTasksOfOrdinaryLength()
+        NeuerOrdner()
+        StundenplanSpeichern()
+        Dim haupt = Starten()
+        Klicken(haupt.lb32)
+        Dim aufgaben = Fenster(Of Form3)()
+        For n = 1 To 5
+            aufgaben.TextBox1.Text = "Arbeitsblatt Bruchrechnen Nr. " & n
+            aufgaben.Button1.PerformClick()
+        Next
+        aufgaben.Button2.PerformClick()
+        Assert.True(Warten(Function() haupt.Enabled))
+
+        Klicken(haupt.lb32)
+        Assert.Equal("Arbeitsblatt Bruchrechnen Nr. 5", Fenster(Of Form3)().CheckBox5.Text)
+    End Sub
+
     ''' <summary>
     ''' Form3's <<<Arbeiten>>> opens Form4 (exams, green text), <<<Tests>>> Form5 (tests, a single border).
     ''' </summary>
