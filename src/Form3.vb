@@ -16,8 +16,8 @@ Public Class Form3
 
     Private Fach As Short
     Private abc As String
-    ' The default record of 128 bytes holds about 23 characters per task once all five are filled;
-    ' a longer record keeps ordinary task texts from raising "Bad record length".
+    ' One record of Hausaufgaben.dll holds a subject's five tasks, so it is longer than the
+    ' default 128 bytes: about 200 characters a task.
     Private Const Satzlänge As Integer = 1024
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
