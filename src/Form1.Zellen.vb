@@ -1,10 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-
-#Region " Windows Form Designer generated code "
-
-#End Region
     ''' <summary>
     ''' Sets the border of every cell whose text equals was: FixedSingle when wie is True (the
     ''' default), Fixed3D when it is False. Cells with other text are not touched. To move the mark

@@ -1,11 +1,5 @@
-Imports System.ComponentModel
-Imports System.Reflection.Assembly
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-
-#End Region
 
     ''' <summary>
     ''' Colors every slot whose text equals was: green when wie is True or omitted, black when wie
