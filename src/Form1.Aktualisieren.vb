@@ -165,9 +165,8 @@ Partial Public Class Form1
         lb48.BorderStyle = BorderStyle.Fixed3D
         lb49.BorderStyle = BorderStyle.Fixed3D
         lb50.BorderStyle = BorderStyle.Fixed3D
-        Dim z, i, zahl As Short
+        Dim i As Short
         Dim frei As Short
-        Dim datei As String
         For i = 0 To 4
             Abruf(i).a = ""
             Abruf(i).b = ""
@@ -253,8 +252,7 @@ Partial Public Class Form1
             ' out again.
             frei = FreeFile()
 
-            datei = "Stundenplan.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "Stundenplan.dll", OpenMode.Random)
 
             For i = 0 To 4
                 ' Random-mode record numbers start at 1, so array slot i comes from record i + 1.
@@ -269,8 +267,7 @@ Partial Public Class Form1
 
             frei = FreeFile()
 
-            datei = "merksache.abc"
-            FileOpen(frei, datei, OpenMode.Input)
+            FileOpen(frei, "merksache.abc", OpenMode.Input)
             ' Only the first line of the file is kept. This handler never clears abc, so if the
             ' file is missing abc keeps its earlier value.
             abc = LineInput(frei)
@@ -278,8 +275,7 @@ Partial Public Class Form1
         End If
         If File.Exists("NotHaus.dll") Then
             frei = FreeFile()
-            datei = "NotHaus.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "NotHaus.dll", OpenMode.Random)
             ' With no record number, FileGet reads the next record. Right after opening that is
             ' the first, so the whole flag set is a single record.
             FileGet(frei, HN)
@@ -290,8 +286,7 @@ Partial Public Class Form1
         End If
         If File.Exists("Arbeit.dll") Then
             frei = FreeFile()
-            datei = "Arbeit.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "Arbeit.dll", OpenMode.Random)
             ' Thirteen records fill nächste(0) to nächste(12).
             For i = 0 To 12
                 FileGet(frei, nächste(i), i + 1)
@@ -301,8 +296,7 @@ Partial Public Class Form1
         End If
         If File.Exists("NotArb.dll") Then
             frei = FreeFile()
-            datei = "NotArb.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "NotArb.dll", OpenMode.Random)
             FileGet(frei, arb)
             FileClose(frei)
             vergleich()
@@ -310,8 +304,7 @@ Partial Public Class Form1
 
         If File.Exists("Test.dll") Then
             frei = FreeFile()
-            datei = "Test.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "Test.dll", OpenMode.Random)
             ' Thirteen records fill nächsteT(0) to nächsteT(12), matching the slots the delete
             ' handler clears.
             For i = 0 To 12
@@ -321,8 +314,7 @@ Partial Public Class Form1
         End If
         If File.Exists("Nottest.dll") Then
             frei = FreeFile()
-            datei = "Nottest.dll"
-            FileOpen(frei, datei, OpenMode.Random)
+            FileOpen(frei, "Nottest.dll", OpenMode.Random)
             FileGet(frei, Tarb)
             FileClose(frei)
             vergleich()

@@ -5,12 +5,10 @@ Partial Public Class Form1
     ''' up to seven days ahead, both days included.
     ''' </summary>
     Sub Prüfung()
-        Dim Pfad3 As String
         Dim FN As Short = FreeFile()
-        Pfad3 = "Arbeit.dll"
-        FileOpen(FN, Pfad3, OpenMode.Random)
+        FileOpen(FN, "Arbeit.dll", OpenMode.Random)
         Dim Z As Short = 0
-        Dim nummer As Date
+        Dim Datum As Date
         Do
             ' Random-mode record numbers start at 1, so array slot Z holds record Z + 1.
             FileGet(FN, nächste(Z), Z + 1)
@@ -23,13 +21,13 @@ Partial Public Class Form1
                 ' The three parts are joined with dots and converted to Date under the current
                 ' culture. A string that does not parse throws InvalidCastException and ends the
                 ' scan.
-                nummer = nächste(Z).Termin1 & "." & nächste(Z).termin2 & "." & nächste(Z).termin3 'zu Datum parsen. 
+                Datum = nächste(Z).Termin1 & "." & nächste(Z).termin2 & "." & nächste(Z).termin3 'zu Datum parsen. 
                 ' The record's position doubles as the subject code: umwandlung replaces y with
                 ' the name for codes 1 to 13 and leaves any other value as it is.
                 y = Z
                 umwandlung(y) 'Zahl in Fach
-                If nummer >= Now.Date And nummer <= Now.Date.AddDays(7) Then
-                    MsgBox(nummer & "-Arbeit in " & y)
+                If Datum >= Now.Date And Datum <= Now.Date.AddDays(7) Then
+                    MsgBox(Datum & "-Arbeit in " & y)
                 End If
             End If
             Z = Z + 1
@@ -41,12 +39,10 @@ Partial Public Class Form1
     ''' Same scan as Prüfung, but over Test.dll, using nächsteT and ty.
     ''' </summary>
     Sub TPrüfung()
-        Dim Pfad3 As String
         Dim FN As Short = FreeFile()
-        Pfad3 = "Test.dll"
-        FileOpen(FN, Pfad3, OpenMode.Random)
+        FileOpen(FN, "Test.dll", OpenMode.Random)
         Dim Z As Short = 0
-        Dim nummer As Date
+        Dim Datum As Date
         Do
             FileGet(FN, nächsteT(Z), Z + 1)
             Z = Z + 1
@@ -55,11 +51,11 @@ Partial Public Class Form1
         Z = 0
         Do
             If nächsteT(Z).Termin1 <> "" And nächsteT(Z).termin3 <> "" And nächsteT(Z).termin2 <> "" Then
-                nummer = nächsteT(Z).Termin1 & "." & nächsteT(Z).termin2 & "." & nächsteT(Z).termin3 'zu Datum parsen. 
+                Datum = nächsteT(Z).Termin1 & "." & nächsteT(Z).termin2 & "." & nächsteT(Z).termin3 'zu Datum parsen. 
                 ty = Z
                 umwandlungT(ty) 'Zahl in Fach
-                If nummer >= Now.Date And nummer <= Now.Date.AddDays(7) Then
-                    MsgBox(nummer & "-Test in " & ty)
+                If Datum >= Now.Date And Datum <= Now.Date.AddDays(7) Then
+                    MsgBox(Datum & "-Test in " & ty)
                 End If
             End If
             Z = Z + 1
@@ -168,11 +164,9 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Five records, one per weekday, each holding ten lesson fields a to j.
         If System.IO.File.Exists("Stundenplan.dll") Then
-            Dim Stundenplan As String
             Dim FN As Short = FreeFile()
-            Stundenplan = "Stundenplan.dll"
 
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "Stundenplan.dll", OpenMode.Random)
 
             Dim Z As Short = 0
 
@@ -186,27 +180,21 @@ Partial Public Class Form1
         ' abc is set before the vergleich calls further down.
         If System.IO.File.Exists("merksache.abc") Then
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "merksache.abc"
-            FileOpen(FN, Stundenplan, OpenMode.Input)
+            FileOpen(FN, "merksache.abc", OpenMode.Input)
             abc = LineInput(FN)
             FileClose(FN)
         End If
         If System.IO.File.Exists("NotHaus.dll") Then
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "NotHaus.dll"
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "NotHaus.dll", OpenMode.Random)
 
             FileGet(FN, HN)
             FileClose(FN)
             vergleich()
         End If
         If System.IO.File.Exists("Arbeit.dll") Then
-            Dim Stundenplan As String
             Dim FN As Short = FreeFile()
-            Stundenplan = "Arbeit.dll"
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "Arbeit.dll", OpenMode.Random)
             Dim Z As Short = 0
             Do
                 FileGet(FN, nächste(Z), Z + 1)
@@ -217,19 +205,15 @@ Partial Public Class Form1
         End If
         If System.IO.File.Exists("NotArb.dll") Then
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "NotArb.dll"
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "NotArb.dll", OpenMode.Random)
             FileGet(FN, arb)
             FileClose(FN)
             vergleich()
         End If
         If System.IO.File.Exists("Test.dll") Then
-            Dim Stundenplan As String
             Dim FN As Short = FreeFile()
-            Stundenplan = "Test.dll"
 
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "Test.dll", OpenMode.Random)
 
             Dim Z As Short = 0
             Do
@@ -241,10 +225,8 @@ Partial Public Class Form1
         End If
         If System.IO.File.Exists("Nottest.dll") Then
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "Nottest.dll"
 
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "Nottest.dll", OpenMode.Random)
             FileGet(FN, Tarb)
             FileClose(FN)
             vergleich()
@@ -313,10 +295,8 @@ Partial Public Class Form1
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If System.IO.File.Exists("Stundenplan.dll") Then
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "Stundenplan.dll"
 
-            FileOpen(FN, Stundenplan, OpenMode.Random)
+            FileOpen(FN, "Stundenplan.dll", OpenMode.Random)
 
             Dim Z As Short = 0
             Do
@@ -349,27 +329,24 @@ Partial Public Class Form1
     ''' merksache.abc, the main window is locked and Form3 is opened.
     ''' </summary>
     Sub weniger(ByVal ort)
-        Dim Pfad1 As String
         Dim FN1 As Short
         entscheidung(ort)
         If Fach = 0 Then
             MsgBox("FREI!!! ^^ ")
         Else
             Timer3.Start()
-            Dim fn2 As New Form3
+            Dim f As New Form3
             FN1 = FreeFile()
-            Pfad1 = "merksache.abc"
-            FileOpen(FN1, Pfad1, OpenMode.Output)
+            FileOpen(FN1, "merksache.abc", OpenMode.Output)
 
             Print(FN1, Fach)
             FileClose(FN1)
             Me.Enabled = False
-            fn2.Show()
+            f.Show()
             ' The empty Kontrolle file is the wait flag. It has to exist before Timer1 starts, or
             ' the first tick would unlock the window at once.
-            Pfad1 = "Kontrolle"
             FN1 = FreeFile()
-            FileOpen(FN1, Pfad1, OpenMode.Output)
+            FileOpen(FN1, "Kontrolle", OpenMode.Output)
 
             FileClose(FN1)
             Timer1.Start()
@@ -418,9 +395,7 @@ Partial Public Class Form1
         Else
             Timer1.Stop()
             Dim FN As Short = FreeFile()
-            Dim Stundenplan As String
-            Stundenplan = "merksache.abc"
-            FileOpen(FN, Stundenplan, OpenMode.Input)
+            FileOpen(FN, "merksache.abc", OpenMode.Input)
             ' The subject code is read again from merksache.abc before the window is unlocked.
             abc = LineInput(FN)
             FileClose(FN)

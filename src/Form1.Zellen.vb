@@ -522,7 +522,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Deletes the saved test records and clears their copy in memory. Everything here depends on
+    ''' Deletes the saved exam records and clears their copy in memory. Everything here depends on
     ''' Arbeit.dll existing: if it is absent, the in-memory entries are left as they are and
     ''' NotArb.dll is kept even when it exists.
     ''' </summary>
@@ -561,7 +561,7 @@ Partial Public Class Form1
             ' contents.
             Kill("Hausaufgaben.dll")
             Dim i As Int16
-            ' The range 0 To 13 is fourteen entries, one more than the test-record loop. HA must
+            ' The range 0 To 13 is fourteen entries, one more than the exam-record loop. HA must
             ' hold at least fourteen elements, and all five fields of each entry are blanked.
             For i = 0 To 13 Step 1
                 HA(i).Nr_1 = ""
