@@ -57,7 +57,7 @@ Public Class Form2
             Abruf(d).j = Stunden(10 * d + 9).Text
         Next
         ' Random-mode record numbers start at 1, so Montag is record 1.
-        Dim nr As Short = CShort(FreeFile())
+        Dim nr As Short = FreeFile()
         FileOpen(nr, "Stundenplan.dll", OpenMode.Random)
         For d = 0 To 4
             FilePut(nr, Abruf(d), d + 1)

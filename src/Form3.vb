@@ -23,18 +23,16 @@ Public Class Form3
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The subject index is the whole content of merksache.abc converted to a Short. It indexes
         ' HA, so it has to lie within 0 to 13 or every later access to HA(Fach) fails.
-        Dim nr As Short = CShort(FreeFile())
-        Dim datei As String = "merksache.abc"
-        FileOpen(nr, datei, OpenMode.Input)
-        Fach = CShort(InputString(nr, CInt(LOF(nr)))) : FileClose(nr)
+        Dim nr As Short = FreeFile()
+        FileOpen(nr, "merksache.abc", OpenMode.Input)
+        Fach = InputString(nr, LOF(nr)) : FileClose(nr)
         ' FileClose without arguments closes every file opened with FileOpen.
         FileClose()
         Dim a As Short
         ' Random-access records are numbered from 1, so HA(a) lives in record a + 1.
         If System.IO.File.Exists("Hausaufgaben.dll") = True Then
-            nr = CShort(FreeFile())
-            datei = "Hausaufgaben.dll"
-            FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
+            nr = FreeFile()
+            FileOpen(nr, "Hausaufgaben.dll", OpenMode.Random, RecordLength:=Satzlänge)
             For a = 0 To 13
                 FileGet(nr, HA(a), a + 1)
             Next
@@ -42,9 +40,8 @@ Public Class Form3
         ElseIf System.IO.File.Exists("Hausaufgaben.dll") = False Then
             ' First start: the file is created with all 14 subjects empty, so later reads find
             ' every record.
-            nr = CShort(FreeFile())
-            datei = "Hausaufgaben.dll"
-            FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
+            nr = FreeFile()
+            FileOpen(nr, "Hausaufgaben.dll", OpenMode.Random, RecordLength:=Satzlänge)
             For a = 0 To 13
                 HA(a).Nr_1 = "nichts"
                 HA(a).Nr_2 = "nichts"
@@ -145,10 +142,9 @@ Public Class Form3
             End If
         End If
 
-        Dim datei As String = "Hausaufgaben.dll"
-        Dim nr As Short = CShort(FreeFile())
+        Dim nr As Short = FreeFile()
         Dim i As Short
-        FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
+        FileOpen(nr, "Hausaufgaben.dll", OpenMode.Random, RecordLength:=Satzlänge)
         For i = 0 To 13
             FilePut(nr, HA(i), 1 + i)
         Next
@@ -173,9 +169,8 @@ Public Class Form3
     ''' time.
     ''' </summary>
     Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Dim nr As Short = CShort(FreeFile())
-        Dim datei As String = "Hausaufgaben.dll"
-        FileOpen(nr, datei, OpenMode.Random, RecordLength:=Satzlänge)
+        Dim nr As Short = FreeFile()
+        FileOpen(nr, "Hausaufgaben.dll", OpenMode.Random, RecordLength:=Satzlänge)
         Dim I As Short
         For I = 0 To 13
             FilePut(nr, HA(I), I + 1)
@@ -216,9 +211,8 @@ Public Class Form3
         End If
 
         Kill("Kontrolle")
-        datei = "NotHaus.dll"
-        nr = CShort(FreeFile())
-        FileOpen(nr, datei, OpenMode.Random)
+        nr = FreeFile()
+        FileOpen(nr, "NotHaus.dll", OpenMode.Random)
         ' Without a record number, FilePut writes at the current position, which is record 1 of
         ' the freshly opened file.
         FilePut(nr, HN)

@@ -46,13 +46,13 @@ Public Class Form4
     End Sub
 
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim nr As Short = CShort(FreeFile())
+        Dim nr As Short = FreeFile()
         FileOpen(nr, "merksache.abc", OpenMode.Input)
-        Fach = CShort(InputString(nr, CInt(LOF(nr)))) : FileClose(nr)
+        Fach = InputString(nr, LOF(nr)) : FileClose(nr)
         Dim a As Short
         ' Record a + 1 holds the subject with code a.
         If System.IO.File.Exists(Datei) Then
-            nr = CShort(FreeFile())
+            nr = FreeFile()
             FileOpen(nr, Datei, OpenMode.Random)
             For a = 0 To 13
                 FileGet(nr, Termine(a), a + 1)
@@ -74,7 +74,7 @@ Public Class Form4
         Termine(Fach).termin2 = Felder(1).Text
         Termine(Fach).termin3 = Felder(2).Text
         Termine(Fach).Thema = Felder(3).Text
-        Dim nr As Short = CShort(FreeFile())
+        Dim nr As Short = FreeFile()
         Dim a As Short
         FileOpen(nr, Datei, OpenMode.Random)
         For a = 0 To 13
@@ -82,7 +82,7 @@ Public Class Form4
         Next
         FileClose(nr)
         Flagge(Felder(0).Text <> "")
-        nr = CShort(FreeFile())
+        nr = FreeFile()
         FileOpen(nr, "schonwiederwas.abc", OpenMode.Output)
         FileClose(nr)
         Me.Close()
@@ -112,7 +112,7 @@ Public Class Form4
             Case 12 : flags.Info = wert
             Case 13 : flags.sport = wert
         End Select
-        Dim nr As Short = CShort(FreeFile())
+        Dim nr As Short = FreeFile()
         FileOpen(nr, flagDatei, OpenMode.Random)
         FilePut(nr, flags)
         FileClose(nr)
